@@ -34,6 +34,7 @@ Public Class InfoBox
         Else
             Message.Text = "Yeni bir sürüm bulunamadı."
         End If
+        sr.Close()
 
     End Sub
 

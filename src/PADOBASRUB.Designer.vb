@@ -126,6 +126,7 @@ Partial Class PADOBASRUB
         Me.AddressBox.Name = "AddressBox"
         Me.AddressBox.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.AddressBox.Size = New System.Drawing.Size(500, 25)
+        Me.AddressBox.TextBox.MinimumSize = New System.Drawing.Size(500, 0)
         '
         'PADOBASRUB
         '

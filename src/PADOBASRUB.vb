@@ -32,6 +32,7 @@ Public Class PADOBASRUB
         Dim MyReader As StreamReader = New StreamReader(MyBrowser.OpenRead(GithubRepository)) ' kaynak okuyucu
         ' Blocks the UI thread until the whole response is read.
         WebPages.Text = MyReader.ReadToEnd
+        MyReader.Close() ' bağlantıyı bırakır; yoksa sonraki istekler bağlantı bekler
     End Sub
 
     ' enter'lı giriş

@@ -1,0 +1,71 @@
+Imports System.Reflection
+
+Public Class WebTests
+    Implements IClassFixture(Of StandInServer)
+
+    ReadOnly server As StandInServer
+
+    Sub New(server As StandInServer)
+        Me.server = server
+    End Sub
+
+    ' Raises a control's event the way Windows Forms does, through its protected On... method.
+    Private Shared Sub Raise(control As Object, method As String, e As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {e})
+    End Sub
+
+    <Fact>
+    Sub GoToPageShowsThePageNamedInTheAddressBox()
+        Dim main As New Global.PADOBASRUB.PADOBASRUB()
+        For Each page In {"anasayfa", "yardim"}
+            main.AddressBox.Text = page
+            main.GoToPage.PerformClick()
+            Assert.Equal(IO.File.ReadAllText(server.File("pages.example/padobasrub/" & page)), main.WebPages.Text)
+        Next
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Sub EnterInTheAddressBoxOpensThePageAndOtherKeysDoNot()
+        Dim main As New Global.PADOBASRUB.PADOBASRUB()
+        main.AddressBox.Text = "haberler"
+        Dim other As New KeyEventArgs(Keys.A)
+        Raise(main.AddressBox, "OnKeyDown", other)
+        Assert.Equal("", main.WebPages.Text)
+        Assert.False(other.Handled)
+        Dim enter As New KeyEventArgs(Keys.Return)
+        Raise(main.AddressBox, "OnKeyDown", enter)
+        Assert.Equal(IO.File.ReadAllText(server.File("pages.example/padobasrub/haberler")), main.WebPages.Text)
+        Assert.True(enter.Handled)
+        Assert.True(enter.SuppressKeyPress)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Sub UpdateSaysSoWhenTheServerHasTheSameVersion()
+        IO.File.WriteAllText(server.File("downloads.example/padobasrub-latest-version.txt"), "1.0.0")
+        Dim info As New InfoBox()
+        Raise(info.ButtonLabel, "OnClick", EventArgs.Empty)
+        Assert.Equal("Yeni bir sürüm bulunamadı.", info.Message.Text)
+        info.Dispose()
+    End Sub
+
+    <Fact>
+    Sub UpdateDownloadsANewerVersionWithTheCredentials()
+        IO.File.WriteAllText(server.File("downloads.example/padobasrub-latest-version.txt"), "1.0.1")
+        Dim working = Environment.CurrentDirectory
+        Environment.CurrentDirectory = server.Folder
+        Try
+            Dim info As New InfoBox()
+            Raise(info.UpdateButton, "OnClick", EventArgs.Empty)
+            info.Dispose()
+        Finally
+            Environment.CurrentDirectory = working
+        End Try
+        Assert.True(server.Saw("401 http://downloads.example/appstorage/files/PADOBASRUB.exe"))
+        Assert.True(server.Saw("200 http://downloads.example/appstorage/files/PADOBASRUB.exe"))
+        Assert.Equal(IO.File.ReadAllBytes(server.File("downloads.example/appstorage/files/PADOBASRUB.exe")),
+                     IO.File.ReadAllBytes(Path.Combine(server.Folder, "PADOBASRUB.exe")))
+    End Sub
+
+End Class
