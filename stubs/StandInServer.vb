@@ -15,9 +15,10 @@ Module StandInServer
         Dim listener As New TcpListener(IPAddress.Loopback, CInt(settings("Port")))
         listener.Start()
         Console.WriteLine("Dinleniyor: 127.0.0.1:" & settings("Port"))
+        Dim userAndPassword = settings("User") & ":" & settings("Password")
         Do
             Using client = listener.AcceptTcpClient(), stream = client.GetStream()
-                Answer(stream, settings("User") & ":" & settings("Password"))
+                Answer(stream, userAndPassword)
             End Using
         Loop
     End Sub
