@@ -26,15 +26,22 @@ Public Class InfoBox
     Private Sub UpdateButton_Click(sender As Object, e As EventArgs) Handles UpdateButton.Click
         Dim uri As String = "http://downloads.example/padobasrub-latest-version.txt"
         Dim client As New WebClient
-        Dim sr As New StreamReader(client.OpenRead(uri))
+        Try
+            Using sr As New StreamReader(client.OpenRead(uri))
 
-        If Application.ProductVersion() <> sr.ReadToEnd() Then
-            client.Credentials = New NetworkCredential("updateuser", "<password>")
-            client.DownloadFile("http://downloads.example/appstorage/files/PADOBASRUB.exe", "PADOBASRUB.exe")
-        Else
-            Message.Text = "Yeni bir sürüm bulunamadı."
-        End If
-        sr.Close()
+                If New Version(sr.ReadToEnd().Trim()) > New Version(Application.ProductVersion()) Then
+                    client.Credentials = New NetworkCredential("updateuser", "<password>")
+                    ' Çalışan programın üzerine yazmaz: yanına indirip adıyla yerine koyar, eskisi .eski olur
+                    client.DownloadFile("http://downloads.example/appstorage/files/PADOBASRUB.exe", "PADOBASRUB.exe.yeni")
+                    If File.Exists("PADOBASRUB.exe") Then File.Replace("PADOBASRUB.exe.yeni", "PADOBASRUB.exe", "PADOBASRUB.exe.eski") Else File.Move("PADOBASRUB.exe.yeni", "PADOBASRUB.exe")
+                    Message.Text = "Yeni sürüm indirildi."
+                Else
+                    Message.Text = "Yeni bir sürüm bulunamadı."
+                End If
+            End Using
+        Catch ex As Exception
+            Message.Text = "Güncelleme yapılamadı: " & ex.Message
+        End Try
 
     End Sub
 

@@ -29,10 +29,14 @@ Public Class PADOBASRUB
     Private Sub GoToPage_Click(sender As Object, e As EventArgs) Handles GoToPage.Click
         Dim GithubRepository As String = "http://pages.example/padobasrub/" + AddressBox.Text
         Dim MyBrowser As New WebClient() ' tarayıcı değişkeni
-        Dim MyReader As StreamReader = New StreamReader(MyBrowser.OpenRead(GithubRepository)) ' kaynak okuyucu
-        ' Blocks the UI thread until the whole response is read.
-        WebPages.Text = MyReader.ReadToEnd
-        MyReader.Close() ' bağlantıyı bırakır; yoksa sonraki istekler bağlantı bekler
+        Try
+            Dim MyReader As StreamReader = New StreamReader(MyBrowser.OpenRead(GithubRepository)) ' kaynak okuyucu
+            ' Blocks the UI thread until the whole response is read.
+            WebPages.Text = MyReader.ReadToEnd
+            MyReader.Close() ' bağlantıyı bırakır; yoksa sonraki istekler bağlantı bekler
+        Catch ex As WebException ' sayfa yok ya da sunucuya ulaşılamıyor
+            WebPages.Text = "Sayfa açılamadı: " & ex.Message
+        End Try
     End Sub
 
     ' enter'lı giriş

@@ -2,13 +2,14 @@ Imports System.Configuration
 Imports System.Diagnostics
 Imports System.Net
 
-' Starts the stand-in web server from stubs/ on a copy of its www folder, and points the
-' program's web requests at it as their proxy.
+' Starts the stand-in web server from stubs/ on a copy of its www folder, points the
+' program's web requests at it as their proxy, and makes that folder the working folder.
 Public Class StandInServer
     Implements IDisposable
 
     ReadOnly server As Process
     ReadOnly log As New Text.StringBuilder()
+    ReadOnly working As String = Environment.CurrentDirectory
     ReadOnly Property Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
     Sub New()
@@ -30,6 +31,7 @@ Public Class StandInServer
         server.BeginOutputReadLine()
         Assert.True(Saw("Dinleniyor"))
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", CInt(port))
+        Environment.CurrentDirectory = Folder
     End Sub
 
     Function File(path As String) As String
@@ -47,6 +49,7 @@ Public Class StandInServer
 
     Sub Dispose() Implements IDisposable.Dispose
         server.Kill()
+        Environment.CurrentDirectory = working
         Directory.Delete(Folder, True)
     End Sub
 End Class

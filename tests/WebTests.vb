@@ -1,3 +1,4 @@
+Imports System.Net
 Imports System.Reflection
 
 Public Class WebTests
@@ -22,6 +23,9 @@ Public Class WebTests
             main.GoToPage.PerformClick()
             Assert.Equal(IO.File.ReadAllText(server.File("pages.example/padobasrub/" & page)), main.WebPages.Text)
         Next
+        main.AddressBox.Text = "yok"
+        main.GoToPage.PerformClick()
+        Assert.StartsWith("Sayfa açılamadı: ", main.WebPages.Text)
         main.Dispose()
     End Sub
 
@@ -42,26 +46,42 @@ Public Class WebTests
     End Sub
 
     <Fact>
-    Sub UpdateSaysSoWhenTheServerHasTheSameVersion()
-        IO.File.WriteAllText(server.File("downloads.example/padobasrub-latest-version.txt"), "1.0.0")
+    Sub UpdateSaysSoWhenTheServerHasNoNewerVersion()
+        For Each version In {"1.0.0", "1.0.0" & vbLf, "0.9.0"}
+            IO.File.WriteAllText(server.File("downloads.example/padobasrub-latest-version.txt"), version)
+            Dim info As New InfoBox()
+            Raise(info.ButtonLabel, "OnClick", EventArgs.Empty)
+            Assert.Equal("Yeni bir sürüm bulunamadı.", info.Message.Text)
+            info.Dispose()
+        Next
+    End Sub
+
+    <Fact>
+    Sub UpdateSaysSoWhenTheServerCannotBeReached()
+        Dim proxy = WebRequest.DefaultWebProxy
+        WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", 1)
         Dim info As New InfoBox()
-        Raise(info.ButtonLabel, "OnClick", EventArgs.Empty)
-        Assert.Equal("Yeni bir sürüm bulunamadı.", info.Message.Text)
+        Try
+            Raise(info.UpdateButton, "OnClick", EventArgs.Empty)
+        Finally
+            WebRequest.DefaultWebProxy = proxy
+        End Try
+        Assert.StartsWith("Güncelleme yapılamadı: ", info.Message.Text)
         info.Dispose()
     End Sub
 
     <Fact>
     Sub UpdateDownloadsANewerVersionWithTheCredentials()
         IO.File.WriteAllText(server.File("downloads.example/padobasrub-latest-version.txt"), "1.0.1")
-        Dim working = Environment.CurrentDirectory
-        Environment.CurrentDirectory = server.Folder
-        Try
+        ' The running program's own file, as when it is started from the working folder.
+        IO.File.WriteAllText("PADOBASRUB.exe", "eski")
+        Using running = IO.File.OpenRead("PADOBASRUB.exe")
             Dim info As New InfoBox()
             Raise(info.UpdateButton, "OnClick", EventArgs.Empty)
+            Assert.Equal("Yeni sürüm indirildi.", info.Message.Text)
+            Assert.Equal("eski", New StreamReader(running).ReadToEnd())
             info.Dispose()
-        Finally
-            Environment.CurrentDirectory = working
-        End Try
+        End Using
         Assert.True(server.Saw("401 http://downloads.example/appstorage/files/PADOBASRUB.exe"))
         Assert.True(server.Saw("200 http://downloads.example/appstorage/files/PADOBASRUB.exe"))
         Assert.Equal(IO.File.ReadAllBytes(server.File("downloads.example/appstorage/files/PADOBASRUB.exe")),
