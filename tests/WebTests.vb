@@ -85,7 +85,7 @@ Public Class WebTests
         Assert.True(server.Saw("401 http://downloads.example/appstorage/files/PADOBASRUB.exe"))
         Assert.True(server.Saw("200 http://downloads.example/appstorage/files/PADOBASRUB.exe"))
         Assert.Equal(IO.File.ReadAllBytes(server.File("downloads.example/appstorage/files/PADOBASRUB.exe")),
-                     IO.File.ReadAllBytes(Path.Combine(server.Folder, "PADOBASRUB.exe")))
+                     IO.File.ReadAllBytes("PADOBASRUB.exe"))
     End Sub
 
 End Class
