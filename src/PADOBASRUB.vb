@@ -27,10 +27,10 @@ Public Class PADOBASRUB
 
     ' Sayfaya gitmek için 
     Private Sub GoToPage_Click(sender As Object, e As EventArgs) Handles GoToPage.Click
-        Dim GithubRepository As String = "http://pages.example/padobasrub/" + AddressBox.Text
+        Dim PageAddress As String = "http://pages.example/padobasrub/" + AddressBox.Text
         Dim MyBrowser As New WebClient() ' tarayıcı değişkeni
         Try
-            Dim MyReader As StreamReader = New StreamReader(MyBrowser.OpenRead(GithubRepository)) ' kaynak okuyucu
+            Dim MyReader As StreamReader = New StreamReader(MyBrowser.OpenRead(PageAddress)) ' kaynak okuyucu
             ' Blocks the UI thread until the whole response is read.
             WebPages.Text = MyReader.ReadToEnd
             MyReader.Close() ' bağlantıyı bırakır; yoksa sonraki istekler bağlantı bekler
