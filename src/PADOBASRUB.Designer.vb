@@ -27,7 +27,7 @@ Partial Class PADOBASRUB
         Me.WindowControlBox = New System.Windows.Forms.ToolStrip()
         Me.CloseWindow = New System.Windows.Forms.ToolStripButton()
         Me.MinimizeWindow = New System.Windows.Forms.ToolStripButton()
-        Me.Label1 = New System.Windows.Forms.ToolStripLabel()
+        Me.SpacerLabel = New System.Windows.Forms.ToolStripLabel()
         Me.Info = New System.Windows.Forms.ToolStripButton()
         Me.GoToPage = New System.Windows.Forms.ToolStripButton()
         Me.WindowLabel = New System.Windows.Forms.ToolStripLabel()
@@ -53,7 +53,7 @@ Partial Class PADOBASRUB
         '
         Me.WindowControlBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer))
         Me.WindowControlBox.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.WindowControlBox.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CloseWindow, Me.MinimizeWindow, Me.Label1, Me.Info, Me.GoToPage, Me.WindowLabel, Me.AddressBox})
+        Me.WindowControlBox.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CloseWindow, Me.MinimizeWindow, Me.SpacerLabel, Me.Info, Me.GoToPage, Me.WindowLabel, Me.AddressBox})
         Me.WindowControlBox.Location = New System.Drawing.Point(0, 0)
         Me.WindowControlBox.Name = "WindowControlBox"
         Me.WindowControlBox.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -80,12 +80,12 @@ Partial Class PADOBASRUB
         Me.MinimizeWindow.Size = New System.Drawing.Size(23, 22)
         Me.MinimizeWindow.Text = "Küçült"
         '
-        'Label1
+        'SpacerLabel
         '
-        Me.Label1.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(44, 22)
-        Me.Label1.Text = "         "
+        Me.SpacerLabel.LinkBehavior = System.Windows.Forms.LinkBehavior.NeverUnderline
+        Me.SpacerLabel.Name = "SpacerLabel"
+        Me.SpacerLabel.Size = New System.Drawing.Size(44, 22)
+        Me.SpacerLabel.Text = "         "
         '
         'Info
         '
@@ -155,7 +155,7 @@ Partial Class PADOBASRUB
     Friend WithEvents WindowControlBox As ToolStrip
     Friend WithEvents CloseWindow As ToolStripButton
     Friend WithEvents MinimizeWindow As ToolStripButton
-    Friend WithEvents Label1 As ToolStripLabel
+    Friend WithEvents SpacerLabel As ToolStripLabel
     Friend WithEvents GoToPage As ToolStripButton
     Friend WithEvents WindowLabel As ToolStripLabel
     Friend WithEvents AddressBox As ToolStripTextBox
